@@ -33,12 +33,9 @@ Namespace ASP
                 Return False
             End Get
         End Property
-        ''' <summary>
-        ''' Context.ApplicationInstance is already an HttpApplication, so this cast never fails.
-        ''' </summary>
         Protected ReadOnly Property ApplicationInstance() As System.Web.HttpApplication
             Get
-                Return CType(Context.ApplicationInstance, System.Web.HttpApplication)
+                Return Context.ApplicationInstance
             End Get
         End Property
 

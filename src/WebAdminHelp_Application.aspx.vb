@@ -42,7 +42,7 @@ Namespace ASP
         End Property
         Protected ReadOnly Property ApplicationInstance() As System.Web.HttpApplication
             Get
-                Return CType(Context.ApplicationInstance, System.Web.HttpApplication)
+                Return Context.ApplicationInstance
             End Get
         End Property
 
